@@ -140,6 +140,7 @@ Namespace DevComponents.Instrumentation
 
         Public Sub New()
             DoubleBuffered = True
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
         End Sub
 
         ''' <summary>Sets every pointer of that name, clamped to its scale, and redraws.</summary>
