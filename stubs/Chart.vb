@@ -61,12 +61,12 @@ Namespace System.Windows.Forms.DataVisualization.Charting
 
     Public Class DataPoint
         Public Property XValue As Double
-        Public Property YValue As Double
+        Public Property YValues As Double()
         Public Property IsValueShownAsLabel As Boolean
         Public Property MarkerSize As Integer
         Public Sub New(xValue As Double, yValue As Double)
             Me.XValue = xValue
-            Me.YValue = yValue
+            Me.YValues = {yValue}
         End Sub
     End Class
 
@@ -139,13 +139,13 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Dim count = 2
             For Each line In Series
                 For Each point In line.Points
-                    top = Math.Max(top, point.YValue)
+                    top = Math.Max(top, point.YValues(0))
                 Next
                 count = Math.Max(count, line.Points.Count)
             Next
             For Each line In Series
                 If line.Points.Count < 2 Then Continue For
-                Dim corners = line.Points.Select(Function(p, i) New PointF(CSng(i * (Width - 1) / (count - 1)), CSng((Height - 1) * (1 - p.YValue / top)))).ToArray()
+                Dim corners = line.Points.Select(Function(p, i) New PointF(CSng(i * (Width - 1) / (count - 1)), CSng((Height - 1) * (1 - p.YValues(0) / top)))).ToArray()
                 Using pen As New Pen(line.Color)
                     e.Graphics.DrawLines(pen, corners)
                 End Using

@@ -1,6 +1,6 @@
 Namespace My
 
-    ''' <summary>The start: KnockMeter is the main form.</summary>
+    ''' <summary>The start: KnockMeter is the main form; under Mono, SerialEvents raises its port's DataReceived.</summary>
     Partial Friend Class MyApplication
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
@@ -15,6 +15,7 @@ Namespace My
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.WindowsApplication2.KnockMeter
+            Global.SerialEvents.Pump(Me.MainForm)
         End Sub
     End Class
 
