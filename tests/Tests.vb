@@ -52,7 +52,7 @@ Module Tests
     Function StartBoard() As Process
         Dim exe = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Board.exe")
         Dim info As New ProcessStartInfo("socat", $"pty,raw,echo=0,link={BoardPort} ""EXEC:mono {exe} {BoardPort}""") With {
-            .UseShellExecute = False, .RedirectStandardError = True}
+            .UseShellExecute = False, .RedirectStandardError = True, .RedirectStandardOutput = True}
         Dim board = Process.Start(info)
         AddHandler board.ErrorDataReceived, Sub(sender, e)
                                                  SyncLock commands
