@@ -399,7 +399,7 @@ Partial Class KnockMeter
         Me.Chart1.BorderlineColor = System.Drawing.Color.Transparent
         Me.Chart1.BorderSkin.BackColor = System.Drawing.Color.Transparent
         Me.Chart1.BorderSkin.BackGradientStyle = System.Windows.Forms.DataVisualization.Charting.GradientStyle.DiagonalLeft
-        Me.Chart1.BorderSkin.BackImage = "C:\Users\kmuser\Downloads\wallpaper-cf2-1440x900.png"
+        Me.Chart1.BorderSkin.BackImage = ""
         Me.Chart1.BorderSkin.BackImageAlignment = System.Windows.Forms.DataVisualization.Charting.ChartImageAlignmentStyle.Center
         Me.Chart1.BorderSkin.PageColor = System.Drawing.Color.Transparent
         Me.Chart1.BorderSkin.SkinStyle = System.Windows.Forms.DataVisualization.Charting.BorderSkinStyle.Sunken
@@ -635,7 +635,7 @@ Partial Class KnockMeter
         Me.Chart2.BorderlineColor = System.Drawing.Color.Transparent
         Me.Chart2.BorderSkin.BackColor = System.Drawing.Color.Transparent
         Me.Chart2.BorderSkin.BackGradientStyle = System.Windows.Forms.DataVisualization.Charting.GradientStyle.DiagonalLeft
-        Me.Chart2.BorderSkin.BackImage = "C:\Users\kmuser\Downloads\wallpaper-cf2-1440x900.png"
+        Me.Chart2.BorderSkin.BackImage = ""
         Me.Chart2.BorderSkin.BackImageAlignment = System.Windows.Forms.DataVisualization.Charting.ChartImageAlignmentStyle.Center
         Me.Chart2.BorderSkin.PageColor = System.Drawing.Color.Transparent
         Me.Chart2.BorderSkin.SkinStyle = System.Windows.Forms.DataVisualization.Charting.BorderSkinStyle.Sunken

@@ -57,7 +57,7 @@ Public Class KnockMeter
     Dim ToTaltime As String
     Dim ind As UInteger
     ''' <summary>
-    ''' Holds the last line read by ReadTo; the Finally block parses whatever it holds.
+    ''' Holds the last line read by ReadTo, which objSerial_DataReceived then parses.
     ''' </summary>
     Dim s As String
     Dim g As Array
@@ -104,11 +104,12 @@ Public Class KnockMeter
 
         Catch ex As System.IO.IOException
             MessageBox.Show("Comms interrupted")
-
-        Finally
+            Exit Sub
+        End Try
             'This Will send all information from PiC to PC
             Print_OUT_BOX.BeginInvoke(New UpdatePrintBoxDelegate(AddressOf UpdatePrint), New Object() {s})
-            line = s.Split(",")
+            ' Empty fields pad a line shorter than 17 fields, as from an older board.
+            line = (s & New String(","c, 16)).Split(",")
 
             ' Only lines whose first field contains "RPM:" are parsed, and fields 2 onward are
             ' read only if field 1 contains "KnockValue:". Example: "RPM:3000,KnockValue:120,…"
@@ -198,7 +199,6 @@ Public Class KnockMeter
 
                 End If
             End If
-        End Try
     End Sub
 
     ''' <summary>
@@ -286,7 +286,8 @@ Public Class KnockMeter
                     End If
                 End If
             End If
-
+        Else
+            GoFlag = False
         End If
 
 
@@ -382,7 +383,12 @@ Public Class KnockMeter
                 objSerial.Parity = System.IO.Ports.Parity.None
                 objSerial.StopBits = System.IO.Ports.StopBits.One
                 objSerial.DataBits = 8
-                objSerial.Open()
+                Try
+                    objSerial.Open()
+                Catch ex As Exception
+                    MessageBox.Show("Cannot open " & cmbPort.Text & ": " & ex.Message)
+                    Exit Sub
+                End Try
                 objSerial.DiscardInBuffer()
 
                 BtnSend.Enabled = True

@@ -27,6 +27,7 @@ Module Tests
         Run("send settings needs a connection", AddressOf SendNeedsConnection)
         Run("connect needs a selected port", AddressOf ConnectNeedsPort)
         Run("connect asks the board for its settings", AddressOf ConnectAsksForSettings)
+        Run("connect to a port that cannot open shows why", AddressOf ConnectFails)
         Run("a board line fills the display, charts and gauges", AddressOf BoardLineIsShown)
         Run("send settings reaches the board", AddressOf SendSettings)
         Run("Q and W move the delay", AddressOf DelayUpAndDown)
@@ -130,6 +131,14 @@ Module Tests
         WaitFor(Function() control.Text = text, $"{control.Name} to show ""{text}"" (it shows ""{control.Text}"")")
     End Sub
 
+    Sub WaitForShown(message As String)
+        WaitFor(Function()
+                    SyncLock shown
+                        Return shown.Contains(message)
+                    End SyncLock
+                End Function, "the message " & message)
+    End Sub
+
     Sub Expect(expected As Object, actual As Object)
         If Not Equals(expected, actual) Then Throw New Exception($"expected <{expected}> but got <{actual}>")
     End Sub
@@ -180,6 +189,17 @@ Module Tests
                                  Expect(True, meter.BtnSend.Enabled AndAlso meter.ENTER.Enabled AndAlso meter.ComboBox7.Enabled)
                                  Expect(False, meter.cmbPort.Enabled)
                              End Sub)
+    End Sub
+
+    Sub ConnectFails()
+        Using meter = NewMeter()
+            meter.cmbPort.Items.Add("/dev/ttyUSB7")
+            meter.cmbPort.Text = "/dev/ttyUSB7"
+            meter.BtnConnect.PerformClick()
+            Expect(1, shown.Count)
+            Expect("Connect", meter.BtnConnect.Text)
+            Expect(False, meter.BtnSend.Enabled)
+        End Using
     End Sub
 
     Sub BoardLineIsShown()
@@ -313,12 +333,12 @@ Module Tests
     Sub OlderBoard()
         Connected(LinePort, Sub(meter)
                                 WriteLine("RPM:1500,KnockValue:5,1,2,3,4,500,x,0,0,0,0,8,0,0,9,KnockValue2:6")
-                                WaitFor(Function()
-                                            SyncLock shown
-                                                Return shown.Contains("Older board detected.Press Enter to continue")
-                                            End SyncLock
-                                        End Function, "the older board message")
+                                WaitForShown("Older board detected.Press Enter to continue")
                                 WaitForText(meter.TBknock2, "6")
+                                shown.Clear()
+                                WriteLine("RPM:900,KnockValue:4,1,2,3,4,500")
+                                WaitForShown("Older board detected.Press Enter to continue")
+                                Expect("4", meter.TBKnock.Text)
                             End Sub)
     End Sub
 End Module
