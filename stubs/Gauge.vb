@@ -120,14 +120,6 @@ Namespace DevComponents.Instrumentation
 
     Public Class PointerChangedEventArgs
         Inherits EventArgs
-        Public ReadOnly Property Pointer As GaugePointer
-        Public ReadOnly Property OldValue As Double
-        Public ReadOnly Property NewValue As Double
-        Public Sub New(pointer As GaugePointer, oldValue As Double, newValue As Double)
-            Me.Pointer = pointer
-            Me.OldValue = oldValue
-            Me.NewValue = newValue
-        End Sub
     End Class
 
     Public Class GaugeControl
@@ -151,7 +143,7 @@ Namespace DevComponents.Instrumentation
                         Dim old = pointer.Value
                         pointer.Value = Math.Max(0, Math.Min(dialScale.MaxValue, value))
                         If old <> pointer.Value Then
-                            RaiseEvent PointerValueChanged(Me, New PointerChangedEventArgs(pointer, old, pointer.Value))
+                            RaiseEvent PointerValueChanged(Me, New PointerChangedEventArgs())
                             Invalidate()
                         End If
                     End If
