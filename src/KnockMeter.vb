@@ -70,7 +70,7 @@ Public Class KnockMeter
     ''' no ports, GetPortNames returns an empty array, UBound gives -1 and the loop is skipped;
     ''' Items(0) then throws, and the catch shows the message instead.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub KnockMeter_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         screwdriver = My.Resources.Screwdriver_Pointer1
         DoubleBuffered = True
         g2 = 0
@@ -260,7 +260,7 @@ Public Class KnockMeter
     ''' 1 frequency, 2 gain, 3 time, 4 threshold and 5 cylinder, as their SelectedIndexChanged
     ''' handlers below show.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSend.Click
+    Private Sub BtnSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSend.Click
         If ComboBox1.SelectedIndex <> -1 Then
 
 
@@ -358,7 +358,7 @@ Public Class KnockMeter
     ''' With no port selected, ports are listed again so a device plugged in later can be chosen.
     ''' Items.Add appends, so ports already listed appear a second time.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnConnect.Click
+    Private Sub BtnConnect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnConnect.Click
 
         Dim i As Integer
 
@@ -429,7 +429,7 @@ Public Class KnockMeter
     ''' Timer3 is not stopped and does not check the port, so the gauges keep showing the last
     ''' values.
     ''' </summary>
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDisconnect.Click
+    Private Sub BtnDisconnect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDisconnect.Click
         If objSerial.IsOpen = True Then
             objSerial.Write("S")
             BtnConnect.BackgroundImage = My.Resources.steelimage
@@ -558,11 +558,11 @@ Public Class KnockMeter
     ''' Button1 carries the ToolTipDelayup tip and Button2 the ToolTipDelayDown tip. Each writes one
     ''' letter with no terminator, and both are enabled by Connect and disabled by Disconnect.
     ''' </summary>
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         objSerial.Write("Q")
     End Sub
 
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         objSerial.Write("W")
     End Sub
 
@@ -575,7 +575,7 @@ Public Class KnockMeter
         End If
     End Sub
 
-    Private Sub ENTER_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ENTER.Click
+    Private Sub ENTER_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ENTER.Click
         ' IsNumeric also accepts decimal text, so "12.5" passes and is sent as typed, giving
         ' "E12.5N".
         If IsNumeric(TextBox1.Text) Then
