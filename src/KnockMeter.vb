@@ -46,10 +46,10 @@ Public Class KnockMeter
     Dim CurrentKnock2 As UInteger
 
     Dim CurrentDelay As String
-    Dim s3 As String
+    Dim SettingsMessage As String
     Dim screwdriver As System.Drawing.Icon
     Dim m1 As String
-    Dim d As String
+    Dim TimeText As String
     ''' <summary>
     ''' Changed only by SET_Gauge, in steps of 10 starting from 0.
     ''' </summary>
@@ -59,7 +59,7 @@ Public Class KnockMeter
     ''' <summary>
     ''' Holds the last line read by ReadTo, which objSerial_DataReceived then parses.
     ''' </summary>
-    Dim s As String
+    Dim BoardLine As String
     Dim g As Array
     Dim g2 As UInteger
     Dim h As UInteger
@@ -99,7 +99,7 @@ Public Class KnockMeter
         Try 'Normal tasks~~~~~~~~~~~
             ' ReadTo blocks until a carriage return arrives and returns the text before it, so
             ' each call yields one board line without the terminator.
-            s = objSerial.ReadTo(vbCr)
+            BoardLine = objSerial.ReadTo(vbCr)
 
 
         Catch ex As System.IO.IOException
@@ -107,9 +107,9 @@ Public Class KnockMeter
             Exit Sub
         End Try
             'This Will send all information from PiC to PC
-            Print_OUT_BOX.BeginInvoke(New UpdatePrintBoxDelegate(AddressOf UpdatePrint), New Object() {s})
+            Print_OUT_BOX.BeginInvoke(New UpdatePrintBoxDelegate(AddressOf UpdatePrint), New Object() {BoardLine})
             ' Empty fields pad a line shorter than 17 fields, as from an older board.
-            line = (s & New String(","c, 16)).Split(",")
+            line = (BoardLine & New String(","c, 16)).Split(",")
 
             ' Only lines whose first field contains "RPM:" are parsed, and fields 2 onward are
             ' read only if field 1 contains "KnockValue:". Example: "RPM:3000,KnockValue:120,…"
@@ -162,17 +162,17 @@ Public Class KnockMeter
 
 
                     End If
-                    ' d is a String, so the number goes through CInt and back to text. For
+                    ' TimeText is a String, so the number goes through CInt and back to text. For
                     ' example, "0042" is shown as "42". Field 15 is the delay time and field 12
                     ' the integration time.
                     If IsNumeric(line(15)) Then               'Delay Time
 
-                        d = CInt(line(15))
-                        DelayTimeBox.BeginInvoke(New UpdateDelayTimeBox(AddressOf UpdateDelay), New Object() {d})
+                        TimeText = CInt(line(15))
+                        DelayTimeBox.BeginInvoke(New UpdateDelayTimeBox(AddressOf UpdateDelay), New Object() {TimeText})
                     End If
                     If IsNumeric(line(12)) Then          'integration time
-                        d = CInt(line(12))
-                        TextBox2.BeginInvoke(New UpdateIntegrationTimeBox(AddressOf UpdateIntegration), New Object() {d})
+                        TimeText = CInt(line(12))
+                        TextBox2.BeginInvoke(New UpdateIntegrationTimeBox(AddressOf UpdateIntegration), New Object() {TimeText})
                     End If
                     ' A non-numeric field 7 is treated as a line from an older board. The modal
                     ' message box is shown on this serial thread and holds up further reads until
@@ -298,7 +298,7 @@ Public Class KnockMeter
             ' returns; threshold and cylinder are sent as item text with no separator between
             ' them. The whole message is framed by "y". Example: indices 1, 10, 20, 5 with items
             ' "300" and "4" give "y1␍10␍20␍5␍3004y".
-            s3 = "y" &
+            SettingsMessage = "y" &
                  ComboBox6.SelectedIndex &
                  vbCr &
                  ComboBox1.SelectedIndex &
@@ -312,7 +312,7 @@ Public Class KnockMeter
                  "y"
 
             If objSerial.IsOpen = True Then
-                objSerial.Write(s3)
+                objSerial.Write(SettingsMessage)
 
 
             ElseIf objSerial.IsOpen = False Then
