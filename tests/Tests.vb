@@ -149,6 +149,12 @@ Module Tests
         lineIn.Flush()
     End Sub
 
+    Sub ChooseAllSettings(meter As KnockMeter)
+        For Each combo In {meter.ComboBox1, meter.ComboBox2, meter.ComboBox3, meter.ComboBox4, meter.ComboBox5, meter.ComboBox6}
+            combo.SelectedIndex = 1
+        Next
+    End Sub
+
     Sub SendNeedsAllSettings()
         Using meter = NewMeter()
             meter.ComboBox1.SelectedIndex = 3
@@ -160,9 +166,7 @@ Module Tests
 
     Sub SendNeedsConnection()
         Using meter = NewMeter()
-            For Each combo In {meter.ComboBox1, meter.ComboBox2, meter.ComboBox3, meter.ComboBox4, meter.ComboBox5, meter.ComboBox6}
-                combo.SelectedIndex = 1
-            Next
+            ChooseAllSettings(meter)
             Expect(True, meter.Freq.Visible)
             meter.BtnSend.Enabled = True
             meter.BtnSend.PerformClick()
@@ -289,9 +293,7 @@ Module Tests
                                  Expect("Connect", meter.BtnConnect.Text)
                                  Expect(False, meter.BtnSend.Enabled OrElse meter.ENTER.Enabled OrElse meter.ComboBox7.Enabled)
                                  meter.BtnSend.Enabled = True
-                                 For Each combo In {meter.ComboBox1, meter.ComboBox2, meter.ComboBox3, meter.ComboBox4, meter.ComboBox5, meter.ComboBox6}
-                                     combo.SelectedIndex = 1
-                                 Next
+                                 ChooseAllSettings(meter)
                                  meter.BtnSend.PerformClick()
                                  Expect("NOT Connected!!", shown.LastOrDefault())
                              End Sub)
